@@ -93,11 +93,11 @@ Public Class Form1
 
             FileClose(1)
             Try
-                FileOpen(1, "C:\Data\SurfURL.txt", OpenMode.Output)
+                FileOpen(1, "C:\DATA\SurfURL.txt", OpenMode.Output)
             Catch errFileOpenDir As IO.DirectoryNotFoundException
                 FileClose(1)
                 MkDir("C:\DATA")
-                FileOpen(1, "C:\Data\SurfURL.txt", OpenMode.Output)
+                FileOpen(1, "C:\DATA\SurfURL.txt", OpenMode.Output)
                 ' Default entry format is URL,seconds,views left,start date: 10 seconds per view,
                 ' 1000 views, due from today.
                 PrintLine(1, "http://www.soldavex.example,10,1000," & Today.Date)
@@ -129,8 +129,8 @@ Public Class Form1
                 ' A line without a valid date replaces the whole list with the default entry, and
                 ' the user must start again.
                 FileClose(1)
-                Kill("C:\Data\SurfURL.txt")
-                FileOpen(1, "C:\Data\SurfURL.txt", OpenMode.Output)
+                Kill("C:\DATA\SurfURL.txt")
+                FileOpen(1, "C:\DATA\SurfURL.txt", OpenMode.Output)
                 PrintLine(1, "http://www.soldavex.example,10,1000," & Today.Date)
                 FileClose(1)
                 MessageBox.Show("Please restart with a new surf list!", "Upgrade", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -144,13 +144,13 @@ Public Class Form1
             MsgBox("There is no web site in your surf list. Please restart with a new surf list!", MsgBoxStyle.Exclamation, "No surf list")
             FileClose(1)
             Try
-                FileOpen(1, "C:\Data\SurfURL.txt", OpenMode.Output)
+                FileOpen(1, "C:\DATA\SurfURL.txt", OpenMode.Output)
                 PrintLine(1, "http://www.soldavex.example,10,1000," & Today.Date)
                 FileClose(1)
             Catch errFileOpenDir As IO.DirectoryNotFoundException
                 FileClose(1)
                 MkDir("C:\DATA")
-                FileOpen(1, "C:\Data\SurfURL.txt", OpenMode.Output)
+                FileOpen(1, "C:\DATA\SurfURL.txt", OpenMode.Output)
                 PrintLine(1, "http://www.soldavex.example,10,1000," & Today.Date)
                 FileClose(1)
             End Try
@@ -357,7 +357,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub AxWebBrowser1_NavigateError(ByVal sender As System.Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_NavigateErrorEvent)
+    Private Sub AxWebBrowser1_NavigateError(ByVal sender As System.Object, ByVal e As AxSHDocVw.DWebBrowserEvents2_NavigateErrorEvent) Handles AxWebBrowser1.NavigateError
         MessageBox.Show("Browser Error occured!", "Error 101", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
     End Sub
@@ -393,7 +393,7 @@ Public Class Form1
 
         If Not CurrtDir.Exists Then
             CurrtDir.Create()
-            FileOpen(1, "C:\Data\SurfURL.txt", OpenMode.Output)
+            FileOpen(1, "C:\DATA\SurfURL.txt", OpenMode.Output)
             PrintLine(1, "http://www.soldavex.example,10,1000," & Today.Date)
             FileClose(1)
 
@@ -428,7 +428,7 @@ Public Class Form1
         AxWebBrowser1.Navigate("http://www.soldavex.example/members/register.html")
     End Sub
 
-    Private Sub ComboBox1_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.DropDown
         ComboBox1.Items.Clear()
         FileOpen(1, "C:\DATA\address.txt", OpenMode.Input)
         While Not EOF(1)
@@ -439,6 +439,8 @@ Public Class Form1
 
     Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
         WinSgn.ShowDialog()
+        ' Mono raises no Activated when a modal dialog closes; where it does, the flag is already clear.
+        doit()
     End Sub
 
 
