@@ -18,7 +18,7 @@ Public Class Surf
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If TextBox1.Text.Trim = "" Then
-            MsgBox("Please type the address of the web site.", MsgBoxStyle.Exclamation, "Add a new site")
+            MsgBox("Please type the address of the web site.", MsgBoxStyle.Exclamation, "No address")
             Exit Sub
         End If
         ' The line format Form1 reads: URL,seconds as two digits,views left,start date.
