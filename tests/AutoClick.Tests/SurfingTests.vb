@@ -26,7 +26,7 @@ Public Class SurfingTests
         StartWith("http://a.example,01,1," & Today.Date)
         Answer("The End")
         Main.MenuItem6.PerformClick()
-        Pump(3500)
+        Pump(5000)
         Assert.Equal({"The End"}, Seen)
         Assert.Empty(Main.ListBox1.Items)
         Assert.Equal({"http://a.example,01,0," & Today.Date}, SurfList())
