@@ -10,6 +10,7 @@ Public MustInherit Class FormTest
     Protected ReadOnly Main As Form1
     Protected ReadOnly Seen As New List(Of String)
     Private ReadOnly Timers As New List(Of Timer)
+    Private ReadOnly Answered As New List(Of Form)
 
     Protected Sub New()
         Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
@@ -49,6 +50,7 @@ Public MustInherit Class FormTest
                                If f Is Nothing Then Exit Sub
                                t.Stop()
                                Seen.Add(caption)
+                               Answered.Add(f)
                                If act IsNot Nothing Then act(f)
                                If button IsNot Nothing Then f.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
                            End Sub
@@ -71,10 +73,8 @@ Public MustInherit Class FormTest
             Main.Close()
         End If
         Timers.ForEach(Sub(t) t.Dispose())
-        ' Disposed here, as Mono's finalizer fails on a dialog that still has an owner.
-        For Each dialog In Main.OwnedForms
-            dialog.Dispose()
-        Next
+        ' Mono's finalizer fails on a dialog whose owner is disposed, so each one lets go of it here.
+        Answered.ForEach(Sub(f) f.Owner = Nothing)
         Main.Dispose()
     End Sub
 End Class
