@@ -73,7 +73,7 @@ Public Class Form1
         Dim MyNewsText As String
         Dim MyURLName As String
         Dim incount As Double
-        Dim ArrayNum As Byte = 0
+        Dim ArrayNum As Integer = 0
 
         ' Buttons(3) is the Stop Surf button; Stop disables it again.
         ToolBar1.Buttons(3).Enabled = True
@@ -87,13 +87,14 @@ Public Class Form1
             ' File number 1 is shared by every file routine in this form, so each must close it
             ' before another opens it.
             FileOpen(1, "C:\DATA\SurfURL.txt", OpenMode.Input)
-        Catch SurfURLnotFound As IO.FileNotFoundException
-        Catch SurfURLnotFound As IO.DirectoryNotFoundException
+        Catch SurfURLnotFound As IO.IOException When TypeOf SurfURLnotFound Is IO.FileNotFoundException Or TypeOf SurfURLnotFound Is IO.DirectoryNotFoundException
             MsgBox("Your surf list was empty. I'll start with default and you can add to your list.", MsgBoxStyle.Exclamation, "Default Surf")
 
             FileClose(1)
             Try
                 FileOpen(1, "C:\DATA\SurfURL.txt", OpenMode.Output)
+                PrintLine(1, "http://www.soldavex.example,10,1000," & Today.Date)
+                FileClose(1)
             Catch errFileOpenDir As IO.DirectoryNotFoundException
                 FileClose(1)
                 MkDir("C:\DATA")
@@ -167,7 +168,7 @@ Public Class Form1
             Catch
                 ' Try to avoid race conditions on slow machines.
                 ' Make sure we click the Stop buttom first
-                MenuItem11.PerformClick()
+                MenuItem7.PerformClick()
 
             End Try
 
@@ -227,12 +228,12 @@ Public Class Form1
             End If
             ' The count is taken down for the site just switched to, and the new value is written
             ' to the file at once.
-            If hits(ListBox1.SelectedIndex) > 0 Then
+            If hits(ListBox1.SelectedIndex) > 1 Then
                 hits(ListBox1.SelectedIndex) = hits(ListBox1.SelectedIndex) - 1
                 UpdateSurf(ListBox1.SelectedItem, hits(ListBox1.SelectedIndex))
 
             Else
-                UpdateSurf(ListBox1.SelectedItem, hits(ListBox1.SelectedIndex))
+                UpdateSurf(ListBox1.SelectedItem, hits(ListBox1.SelectedIndex) - 1)
                 Dim removedIndex As Integer = ListBox1.SelectedIndex
                 ' Shifts later counts down one slot so hits stays aligned with the list after
                 ' RemoveAt. Removing index 2 copies the 253 counts at 3..255 into 2..254.
@@ -520,7 +521,7 @@ Public Class Form1
     Public Function GoGadjet(ByVal gogo As String) As String
         'This should check the new address and if it's missing http:// because the user typed in
         ' just a host name, it adds it. I got the idea from BoxSurf software.
-        If gogo.StartsWith("https") = False And gogo.StartsWith("http") = False And gogo.StartsWith("HTTPS") = False And gogo.StartsWith("HTTP") = False Then
+        If gogo.StartsWith("https://") = False And gogo.StartsWith("http://") = False And gogo.StartsWith("HTTPS://") = False And gogo.StartsWith("HTTP://") = False Then
             gogo = "http://" & gogo
             Return gogo
         Else

@@ -62,6 +62,24 @@ Public Class SurfingTests
     End Sub
 
     <Fact>
+    Public Sub MissingListIsReplacedWithTheDefault()
+        StartWith()
+        IO.File.Delete("C:\DATA\SurfURL.txt")
+        Answer("Default Surf")
+        Main.MenuItem6.PerformClick()
+        Assert.Equal({"Default Surf"}, Seen)
+        Assert.Equal({"http://www.soldavex.example,10,1000," & Today.Date}, SurfList())
+    End Sub
+
+    <Fact>
+    Public Sub FirstSiteOfNoSecondsStopsSurfing()
+        StartWith("http://a.example,00,5," & Today.Date, "http://b.example,01,5," & Today.Date)
+        Main.MenuItem6.PerformClick()
+        Assert.False(Main.Timer2.Enabled)
+        Assert.Equal("Surfing Stopped!", Main.StatusBar1.Panels(0).Text)
+    End Sub
+
+    <Fact>
     Public Sub ToolbarStopHaltsAndRestartSurfsAgain()
         StartWith("http://a.example,02,5," & Today.Date)
         ClickTool(2)
