@@ -216,16 +216,21 @@ Public Class Form1
         If ListBox1.Items.Count > 0 Then
             ' Advances to the next site, wrapping to the first after the last, and restarts the
             ' elapsed-seconds count.
-            If ListBox1.SelectedIndex <= ListBox1.Items.Count - 2 Then
-                ListBox1.SelectedIndex = ListBox1.SelectedIndex + 1
-                ' need to error handle the switch
-                SwitchURl(ListBox1.SelectedItem)
-                counter = 0
-            Else
-                ListBox1.SelectedIndex = 0
-                SwitchURl(ListBox1.SelectedItem)
-                counter = 0
-            End If
+            Try
+                If ListBox1.SelectedIndex <= ListBox1.Items.Count - 2 Then
+                    ListBox1.SelectedIndex = ListBox1.SelectedIndex + 1
+                    SwitchURl(ListBox1.SelectedItem)
+                    counter = 0
+                Else
+                    ListBox1.SelectedIndex = 0
+                    SwitchURl(ListBox1.SelectedItem)
+                    counter = 0
+                End If
+            Catch
+                ' As in Surf, a site that cannot be switched to (seconds of 00) stops surfing.
+                MenuItem7.PerformClick()
+                Exit Sub
+            End Try
             ' The count is taken down for the site just switched to, and the new value is written
             ' to the file at once.
             If hits(ListBox1.SelectedIndex) > 1 Then

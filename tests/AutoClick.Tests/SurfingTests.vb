@@ -71,10 +71,13 @@ Public Class SurfingTests
         Assert.Equal({"http://www.soldavex.example,10,1000," & Today.Date}, SurfList())
     End Sub
 
-    <Fact>
-    Public Sub FirstSiteOfNoSecondsStopsSurfing()
-        StartWith("http://a.example,00,5," & Today.Date, "http://b.example,01,5," & Today.Date)
+    <Theory>
+    <InlineData("00", "01")>
+    <InlineData("01", "00")>
+    Public Sub SiteOfNoSecondsStopsSurfing(ByVal first As String, ByVal second As String)
+        StartWith("http://a.example," & first & ",5," & Today.Date, "http://b.example," & second & ",5," & Today.Date)
         Main.MenuItem6.PerformClick()
+        Pump(1500)
         Assert.False(Main.Timer2.Enabled)
         Assert.Equal("Surfing Stopped!", Main.StatusBar1.Panels(0).Text)
     End Sub
