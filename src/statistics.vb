@@ -1,10 +1,14 @@
+''' <summary>
+''' The About dialog's layout, showing counts from the surf list in place of the version.
+''' </summary>
 Public Class statistics
+    Inherits About
 
     Public Sub New()
         MyBase.New()
 
-        'This call is required by the Windows Form Designer.
-        InitializeComponent()
+        Me.Name = "statistics"
+        Me.Text = "Statistics"
 
     End Sub
 
