@@ -70,9 +70,7 @@ Public Class Form1
 
     Private Sub Surf()
         ' These do all the work for many things
-        Dim MyNewsText As String
         Dim MyURLName As String
-        Dim incount As Double
         Dim ArrayNum As Integer = 0
 
         ' Buttons(3) is the Stop Surf button; Stop disables it again.
@@ -330,7 +328,6 @@ Public Class Form1
             Case 7
                 MenuItem16.PerformClick()
         End Select
-        Dim useless As Integer
     End Sub
 
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
@@ -338,11 +335,10 @@ Public Class Form1
     End Sub
 
     Private Sub StatusBar1_PanelClick(ByVal sender As Object, ByVal e As System.Windows.Forms.StatusBarPanelClickEventArgs) Handles StatusBar1.PanelClick
-        Dim OpenFile As New Process
         Try
             ' Opens the current surf URL in the default handler; a click on any panel does this. A
             ' Win32Exception is dropped without a message, and the beep sounds in every case.
-            Process.Start((StatusBar1.Panels(2).Text))
+            Process.Start(StatusBar1.Panels(2).Text)
 
         Catch Win32excep As System.ComponentModel.Win32Exception
         Catch invalidOper As InvalidOperationException
@@ -395,7 +391,6 @@ Public Class Form1
     Private Sub ChkDir()
         Dim CurrtDir As New IO.DirectoryInfo("C:\DATA")
         Dim CurrtFile As New IO.FileInfo("C:\DATA\address.txt")
-        Dim intSecs As Byte
 
         If Not CurrtDir.Exists Then
             CurrtDir.Create()
@@ -472,7 +467,7 @@ Public Class Form1
             ' is caught. Each flag is cleared after use so the clipboard address is opened once,
             ' and only the first set flag acts per activation.
             If WinSgn.signup = oSignupo And iData.GetDataPresent(DataFormats.Text) Then
-                AxWebBrowser1.Navigate((iData.GetData(DataFormats.Text)))
+                AxWebBrowser1.Navigate(iData.GetData(DataFormats.Text))
                 WinSgn.signup = False
                 Exit Sub
             End If
@@ -481,7 +476,7 @@ Public Class Form1
         End Try
         Try
             If WinSgn.forgotten = oSignupo And iData.GetDataPresent(DataFormats.Text) Then
-                AxWebBrowser1.Navigate((iData.GetData(DataFormats.Text)))
+                AxWebBrowser1.Navigate(iData.GetData(DataFormats.Text))
                 WinSgn.forgotten = False
                 Exit Sub
             End If
@@ -490,7 +485,7 @@ Public Class Form1
         End Try
         Try
             If WinSgn.gofor = oSignupo And iData.GetDataPresent(DataFormats.Text) Then
-                AxWebBrowser1.Navigate((iData.GetData(DataFormats.Text)))
+                AxWebBrowser1.Navigate(iData.GetData(DataFormats.Text))
                 WinSgn.gofor = False
                 Cursor.Current = Cursors.Default
 
