@@ -8,7 +8,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Each dialog is created once and reused, so values set on it, such as the WinSgn flags read
-    ''' in doit, survive between openings.
+    ''' in OpenMemberPage, survive between openings.
     ''' </summary>
     Dim WinSurf As New Surf
     Dim WinElim As New Eliminate
@@ -80,7 +80,7 @@ Public Class Form1
             ListBox1.Items.Clear()
         End If
 
-        Dim gootxt As String
+        Dim SurfLine As String
         Try
             ' File number 1 is shared by every file routine in this form, so each must close it
             ' before another opens it.
@@ -105,17 +105,17 @@ Public Class Form1
             Exit Sub
         End Try
         While Not EOF(1) And ArrayNum <= 255
-            gootxt = LineInput(1).Trim
+            SurfLine = LineInput(1).Trim
             Try
-                If gootxt <> "" Then
+                If SurfLine <> "" Then
                     ' The field after the last comma is the date from which the site may be shown,
                     ' and a later date skips the line. If that field is not a date, CDate throws
                     ' InvalidCastException and the whole list is replaced below.
-                    If CDate(Trim(Mid(gootxt, gootxt.LastIndexOf(",") + 2, gootxt.Length - gootxt.LastIndexOf(",") + 1))) <= Today.Date Then
-                        MyURLName = Mid(gootxt, 1, gootxt.IndexOf(",") + 3)
+                    If CDate(Trim(Mid(SurfLine, SurfLine.LastIndexOf(",") + 2, SurfLine.Length - SurfLine.LastIndexOf(",") + 1))) <= Today.Date Then
+                        MyURLName = Mid(SurfLine, 1, SurfLine.IndexOf(",") + 3)
                         ' Starts two characters past that prefix, at the views-left field. Val
                         ' stops at the next comma, so the example gives 1000.
-                        hits(ArrayNum) = Val(Mid(gootxt, MyURLName.Length + 2, gootxt.LastIndexOf(",")))
+                        hits(ArrayNum) = Val(Mid(SurfLine, MyURLName.Length + 2, SurfLine.LastIndexOf(",")))
                         ' Only sites with views left are listed, and ArrayNum advances only then,
                         ' so hits(i) belongs to ListBox1.Items(i).
                         If hits(ArrayNum) > 0 Then
@@ -162,7 +162,7 @@ Public Class Form1
             Try
                 ' Throws an error if site has no content **** Goof here. *****
                 ' Causes flow to skip Timer2.Enabled = True in SwitchURL
-                SwitchURl(MyURLName)
+                SwitchURL(MyURLName)
             Catch
                 ' Try to avoid race conditions on slow machines.
                 ' Make sure we click the Stop buttom first
@@ -173,27 +173,23 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub SwitchURl(ByVal WhatURL As String)
+    Private Sub SwitchURL(ByVal WhatURL As String)
         'Switch it to the url
         'New URL to switch to
         ' These do all the work for many things
-        Dim MyNewsText As String
-        Dim mynewurl As String
+        Dim MyURL As String
 
         ' Stops the current surf so we don't confuse new surf
         '.User paused
         Timer2.Enabled = False
-        MyNewsText = WhatURL
+        WhatURL = Trim(WhatURL)
+        ' Pick up the URL and remove the seconds from the end
+        MyURL = Mid(WhatURL, 1, WhatURL.Length - 3)
 
-        MyNewsText = Trim(MyNewsText)
-        mynewurl = MyNewsText
-        ' Pick up the URL and remove the hits from the end
-        MyNewsText = Mid(MyNewsText, 1, MyNewsText.Length - 3)
-
-        Dim intSecs As Byte = Val(Mid(mynewurl, mynewurl.Length - 1, 2))
+        Dim intSecs As Byte = Val(Mid(WhatURL, WhatURL.Length - 1, 2))
 
         Try
-            AxWebBrowser1.Navigate(MyNewsText)
+            AxWebBrowser1.Navigate(MyURL)
             AxWebBrowser1.Refresh()
         Catch
         End Try
@@ -207,7 +203,7 @@ Public Class Form1
             Timer3.Enabled = True
             Timer3.Start()
         End If
-        StatusBar1.Panels(2).Text = MyNewsText
+        StatusBar1.Panels(2).Text = MyURL
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
@@ -217,11 +213,11 @@ Public Class Form1
             Try
                 If ListBox1.SelectedIndex <= ListBox1.Items.Count - 2 Then
                     ListBox1.SelectedIndex = ListBox1.SelectedIndex + 1
-                    SwitchURl(ListBox1.SelectedItem)
+                    SwitchURL(ListBox1.SelectedItem)
                     counter = 0
                 Else
                     ListBox1.SelectedIndex = 0
-                    SwitchURl(ListBox1.SelectedItem)
+                    SwitchURL(ListBox1.SelectedItem)
                     counter = 0
                 End If
             Catch
@@ -255,7 +251,7 @@ Public Class Form1
     ''' that line's date. The copy goes to TmpURL.txt and then replaces the original, so file
     ''' numbers 1 and 2 must be free when this runs.
     ''' </summary>
-    Private Sub UpdateSurf(ByVal UpURL As String, ByVal Removeit As Integer)
+    Private Sub UpdateSurf(ByVal UpURL As String, ByVal ViewsLeft As Integer)
         Dim MySurf As String
         Dim MyDate As String
         Dim MyNewUrl As String
@@ -269,7 +265,7 @@ Public Class Form1
             If InStr(MySurf, MyNewUrl) > 0 Then
                 MyDate = Trim(Mid(MySurf, MySurf.LastIndexOf(",") + 2, MySurf.Length - MySurf.LastIndexOf(",") + 1))
 
-                MyNewUrl = MyNewUrl & "," & Removeit & "," & MyDate
+                MyNewUrl = MyNewUrl & "," & ViewsLeft & "," & MyDate
                 PrintLine(2, MyNewUrl)
             Else
                 PrintLine(2, MySurf)
@@ -441,19 +437,18 @@ Public Class Form1
     Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
         WinSgn.ShowDialog()
         ' Mono raises no Activated when a modal dialog closes; where it does, the flag is already clear.
-        doit()
+        OpenMemberPage()
     End Sub
 
 
     ' *** This one saved my butt for back-links ***
     Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        doit()
+        OpenMemberPage()
 
     End Sub
-    Private Sub doit()
+    Private Sub OpenMemberPage()
         ' *** Checks the clipboard for valid URL for our signup pages ***
 
-        Dim oSignupo As Boolean = True
         Dim iData As IDataObject
 
         ' Did this to make it work with web pages but still has issues
@@ -466,7 +461,7 @@ Public Class Form1
             ' iData stays Nothing if the clipboard could not be read, so GetDataPresent throws and
             ' is caught. Each flag is cleared after use so the clipboard address is opened once,
             ' and only the first set flag acts per activation.
-            If WinSgn.signup = oSignupo And iData.GetDataPresent(DataFormats.Text) Then
+            If WinSgn.signup And iData.GetDataPresent(DataFormats.Text) Then
                 AxWebBrowser1.Navigate(iData.GetData(DataFormats.Text))
                 WinSgn.signup = False
                 Exit Sub
@@ -475,7 +470,7 @@ Public Class Form1
 
         End Try
         Try
-            If WinSgn.forgotten = oSignupo And iData.GetDataPresent(DataFormats.Text) Then
+            If WinSgn.forgotten And iData.GetDataPresent(DataFormats.Text) Then
                 AxWebBrowser1.Navigate(iData.GetData(DataFormats.Text))
                 WinSgn.forgotten = False
                 Exit Sub
@@ -484,7 +479,7 @@ Public Class Form1
 
         End Try
         Try
-            If WinSgn.gofor = oSignupo And iData.GetDataPresent(DataFormats.Text) Then
+            If WinSgn.gofor And iData.GetDataPresent(DataFormats.Text) Then
                 AxWebBrowser1.Navigate(iData.GetData(DataFormats.Text))
                 WinSgn.gofor = False
                 Cursor.Current = Cursors.Default
@@ -501,13 +496,13 @@ Public Class Form1
         Close()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' The text is appended as typed, before GoGadjet adds any prefix, and repeats are not
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The text is appended as typed, before AddHttp adds any prefix, and repeats are not
         ' checked.
         FileOpen(1, "C:\DATA\address.txt", OpenMode.Append)
         PrintLine(1, ComboBox1.Text)
         FileClose(1)
-        AxWebBrowser1.Navigate(GoGadjet(ComboBox1.Text))
+        AxWebBrowser1.Navigate(AddHttp(ComboBox1.Text))
     End Sub
 
 
@@ -515,18 +510,18 @@ Public Class Form1
         AxWebBrowser1.Navigate(ComboBox1.SelectedItem)
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        AxWebBrowser2.Navigate(GoGadjet(TextBox1.Text))
+        AxWebBrowser2.Navigate(AddHttp(TextBox1.Text))
     End Sub
 
-    Public Function GoGadjet(ByVal gogo As String) As String
+    Public Function AddHttp(ByVal Address As String) As String
         'This should check the new address and if it's missing http:// because the user typed in
         ' just a host name, it adds it. I got the idea from BoxSurf software.
-        If gogo.StartsWith("https://") = False And gogo.StartsWith("http://") = False And gogo.StartsWith("HTTPS://") = False And gogo.StartsWith("HTTP://") = False Then
-            gogo = "http://" & gogo
-            Return gogo
+        If Address.StartsWith("https://") = False And Address.StartsWith("http://") = False And Address.StartsWith("HTTPS://") = False And Address.StartsWith("HTTP://") = False Then
+            Address = "http://" & Address
+            Return Address
         Else
             ' Don't do anything because it's good.
-            Return gogo
+            Return Address
         End If
 
     End Function
@@ -540,7 +535,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        AxWebBrowser3.Navigate(GoGadjet(TextBox2.Text))
+        AxWebBrowser3.Navigate(AddHttp(TextBox2.Text))
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged

@@ -1,8 +1,8 @@
 Public Class sign
 
     ''' <summary>
-    ''' Set by the button that closed the dialog; Form1.doit then opens the address left on the
-    ''' clipboard in the Main browser and clears the flag.
+    ''' Set by the button that closed the dialog; Form1.OpenMemberPage then opens the address left
+    ''' on the clipboard in the Main browser and clears the flag.
     ''' </summary>
     Public signup, forgotten, gofor As Boolean
 
@@ -27,7 +27,7 @@ Public Class sign
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' Form1.doit sets the cursor back once the page is opened.
+        ' Form1.OpenMemberPage sets the cursor back once the page is opened.
         Cursor.Current = Cursors.WaitCursor
         Clipboard.SetDataObject("http://www.soldavex.example/members/signin.html")
         gofor = True
