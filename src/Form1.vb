@@ -73,8 +73,8 @@ Public Class Form1
         Dim MyURLName As String
         Dim ArrayNum As Integer = 0
 
-        ' Buttons(3) is the Stop Surf button; Stop disables it again.
-        ToolBar1.Buttons(3).Enabled = True
+        ' The Stop Surf button; Stop disables it again.
+        ToolBarButton4.Enabled = True
 
         If ListBox1.Items.Count > 0 Then
             ListBox1.Items.Clear()
@@ -158,7 +158,7 @@ Public Class Form1
             ' The first listed site is shown first; Timer2 moves on to the others.
             ListBox1.SelectedIndex = 0
             MyURLName = ListBox1.SelectedItem
-            StatusBar1.Panels(0).Text = "Surfing..."
+            StatusBarPanel1.Text = "Surfing..."
             Try
                 ' Throws an error if site has no content **** Goof here. *****
                 ' Causes flow to skip Timer2.Enabled = True in SwitchURL
@@ -203,7 +203,7 @@ Public Class Form1
             Timer3.Enabled = True
             Timer3.Start()
         End If
-        StatusBar1.Panels(2).Text = MyURL
+        StatusBarPanel3.Text = MyURL
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
@@ -287,15 +287,15 @@ Public Class Form1
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         Timer2.Enabled = False
         Timer2.Stop()
-        StatusBar1.Panels(0).Text = "Surfing Stopped!"
-        ToolBar1.Buttons(3).Enabled = False
+        StatusBarPanel1.Text = "Surfing Stopped!"
+        ToolBarButton4.Enabled = False
         Timer3.Enabled = False
         Timer3.Stop()
         counter = 0
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        StatusBar1.Panels(1).Text = Date.Now
+        StatusBarPanel2.Text = Date.Now
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
@@ -334,7 +334,7 @@ Public Class Form1
         Try
             ' Opens the current surf URL in the default handler; a click on any panel does this. A
             ' Win32Exception is dropped without a message, and the beep sounds in every case.
-            Process.Start(StatusBar1.Panels(2).Text)
+            Process.Start(StatusBarPanel3.Text)
 
         Catch Win32excep As System.ComponentModel.Win32Exception
         Catch invalidOper As InvalidOperationException
@@ -413,7 +413,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         counter += 1
-        StatusBar1.Panels(3).Text = "Lapsed time: " & counter & " seconds"
+        StatusBarPanel4.Text = "Lapsed time: " & counter & " seconds"
     End Sub
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
