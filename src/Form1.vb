@@ -160,8 +160,7 @@ Public Class Form1
             MyURLName = ListBox1.SelectedItem
             StatusBarPanel1.Text = "Surfing..."
             Try
-                ' Throws an error if site has no content **** Goof here. *****
-                ' Causes flow to skip Timer2.Enabled = True in SwitchURL
+                ' Throws if the site's seconds are 00, which Timer2.Interval does not accept.
                 SwitchURL(MyURLName)
             Catch
                 ' Try to avoid race conditions on slow machines.
